@@ -359,40 +359,6 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' Exactly one flag is set True before Save, so Theme finds a single match. The new colors
-        ' appear the next time Theme runs, which happens on Load.
-        My.Settings.Classic_Silver = True
-        My.Settings.Default_Black = False
-        My.Settings.Pacific_Red = False
-        My.Settings.Pretty_Pink = False
-        My.Settings.Save()
-    End Sub
-
-    Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        My.Settings.Classic_Silver = False
-        My.Settings.Default_Black = True
-        My.Settings.Pacific_Red = False
-        My.Settings.Pretty_Pink = False
-        My.Settings.Save()
-    End Sub
-
-    Private Sub Button9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        My.Settings.Classic_Silver = False
-        My.Settings.Default_Black = False
-        My.Settings.Pacific_Red = True
-        My.Settings.Pretty_Pink = False
-        My.Settings.Save()
-    End Sub
-
-    Private Sub Button8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        My.Settings.Classic_Silver = False
-        My.Settings.Default_Black = False
-        My.Settings.Pacific_Red = False
-        My.Settings.Pretty_Pink = True
-        My.Settings.Save()
-    End Sub
-
     Private Sub Button12_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         Settings.ShowDialog()
     End Sub

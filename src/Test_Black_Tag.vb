@@ -51,11 +51,25 @@ Partial Public Class Test_Black_Tag
     Friend WithEvents RadioButton42 As System.Windows.Forms.RadioButton
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
+    Dim counter As Integer
+    Dim score As Integer
+    Dim Wrong_Answer1 As Boolean
+    Dim Wrong_Answer2 As Boolean
+    Dim Wrong_Answer3 As Boolean
+    Dim Wrong_Answer4 As Boolean
+    Dim Wrong_Answer5 As Boolean
+    Dim Wrong_Answer6 As Boolean
+    Dim Wrong_Answer7 As Boolean
+    Dim Wrong_Answer8 As Boolean
+    Dim Wrong_Answer9 As Boolean
+    Dim Wrong_Answer10 As Boolean
+    Dim Wrong_Answer11 As Boolean
+    Dim Wrong_Answer12 As Boolean
 
     ''' <summary>
     ''' Resets the running count and shows the stored best out of 12.
     ''' </summary>
-    Private Sub Test_Black_Tag_Load(sender As Object, e As EventArgs)
+    Private Sub Test_Black_Tag_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         counter = 0
         Label2.Text = "Best Score:" & My.Settings.BlackTag_Score & "/12"
         ' Only the first theme whose setting is True is applied, in the order silver, black, red,

@@ -1,0 +1,49 @@
+Imports System.Reflection
+
+''' <summary>
+''' What the tests do as a user: click, and see which window a click opened.
+''' </summary>
+Module Ui
+
+    ''' <summary>The program's own default form instances (Form1, About, each rank's windows).</summary>
+    ReadOnly Property Forms As Global.Tae_Kwon_Do_X10.My.MyProject.MyForms
+        Get
+            Return Global.Tae_Kwon_Do_X10.My.MyProject.Forms
+        End Get
+    End Property
+
+    Sub Fail(ByVal message As String)
+        Throw New Exception(message)
+    End Sub
+
+    Sub Expect(ByVal expected As Object, ByVal actual As Object, ByVal what As String)
+        If Not Object.Equals(expected, actual) Then Fail(what & ": expected <" & CStr(expected) & "> but was <" & CStr(actual) & ">")
+    End Sub
+
+    ''' <summary>Clicks a control that has no PerformClick, such as a picture.</summary>
+    Sub Click(ByVal target As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action and tells whether it showed the window (a default instance, looked up anew
+    ''' each time, as the program does); a window that it shows is closed
+    ''' again as soon as it is up, so a modal one returns control to the test.
+    ''' </summary>
+    Function Opens(ByVal which As Func(Of Form), ByVal action As Action) As Boolean
+        Dim window As Form = which()
+        Dim shown As Boolean = False
+        Dim onShown As EventHandler = Sub(sender, e)
+                                          shown = True
+                                          window.Close()
+                                      End Sub
+        AddHandler window.Shown, onShown
+        action()
+        Application.DoEvents()
+        ' A dialog that closes is only hidden, and Shown comes once a window: the next look-up must
+        ' find a new one.
+        window.Dispose()
+        Return shown
+    End Function
+End Module
