@@ -27,6 +27,20 @@ Module Ui
     End Sub
 
     ''' <summary>
+    ''' Answers a quiz question as a user does: opens the option's tab page, picks the option and
+    ''' presses the question's Check button.
+    ''' </summary>
+    Sub Answer(ByVal choice As RadioButton, ByVal check As Button)
+        Dim page As Control = choice.Parent
+        While Not TypeOf page Is TabPage
+            page = page.Parent
+        End While
+        CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
+        choice.Checked = True
+        check.PerformClick()
+    End Sub
+
+    ''' <summary>
     ''' Runs the action and tells whether it showed the window (a default instance, looked up anew
     ''' each time, as the program does); a window that it shows is closed
     ''' again as soon as it is up, so a modal one returns control to the test.
