@@ -154,6 +154,7 @@ Partial Class Yellow_Belt_Terminology
             "Walking Stance --- Gunnun Sogi" & Global.Microsoft.VisualBasic.ChrW(10) & _
             "L-Stance --- Niunja Sogi" & Global.Microsoft.VisualBasic.ChrW(10) & _
             "Parallel Stance --- Narani Sogi" & Global.Microsoft.VisualBasic.ChrW(10) & _
+            "Side Kick --- Yop Chagi" & Global.Microsoft.VisualBasic.ChrW(10) & _
             "Side Piercing Kick --- Yop Cha Jirugi" & Global.Microsoft.VisualBasic.ChrW(10) & _
             "Turning Kick --- Dollyo Chagi" & Global.Microsoft.VisualBasic.ChrW(10) & _
             "Back Piercing Kick --- Dwit Cha Jirugi" & Global.Microsoft.VisualBasic.ChrW(10) & _
