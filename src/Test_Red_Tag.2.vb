@@ -101,6 +101,8 @@ Partial Public Class Test_Red_Tag
         ' control added to the form keeps its old colours until it is added to every list that
         ' applies to it, for both ForeColor and BackColor. The order of the assignments does not
         ' matter, because each one sets a single property on a single control.
+        ' Questions 13 to 16 sit straight on their tab pages and add TextBox26 to TextBox33 and
+        ' RadioButton49 to RadioButton64 to the text box and radio button lists.
         Me.TextBox1.ForeColor = System.Drawing.Color.Black
         Me.TextBox2.ForeColor = System.Drawing.Color.Black
         Me.TextBox3.ForeColor = System.Drawing.Color.Black
@@ -126,6 +128,14 @@ Partial Public Class Test_Red_Tag
         Me.TextBox23.ForeColor = System.Drawing.Color.Black
         Me.TextBox24.ForeColor = System.Drawing.Color.Black
         Me.TextBox25.ForeColor = System.Drawing.Color.Black
+        Me.TextBox26.ForeColor = System.Drawing.Color.Black
+        Me.TextBox27.ForeColor = System.Drawing.Color.Black
+        Me.TextBox28.ForeColor = System.Drawing.Color.Black
+        Me.TextBox29.ForeColor = System.Drawing.Color.Black
+        Me.TextBox30.ForeColor = System.Drawing.Color.Black
+        Me.TextBox31.ForeColor = System.Drawing.Color.Black
+        Me.TextBox32.ForeColor = System.Drawing.Color.Black
+        Me.TextBox33.ForeColor = System.Drawing.Color.Black
 
         ' Radio button text is set directly. The group box ForeColor further down would only reach
         ' radio buttons that have no colour of their own.
@@ -179,6 +189,22 @@ Partial Public Class Test_Red_Tag
         Me.RadioButton46.ForeColor = System.Drawing.Color.Black
         Me.RadioButton47.ForeColor = System.Drawing.Color.Black
         Me.RadioButton48.ForeColor = System.Drawing.Color.Black
+        Me.RadioButton49.ForeColor = System.Drawing.Color.Black
+        Me.RadioButton50.ForeColor = System.Drawing.Color.Black
+        Me.RadioButton51.ForeColor = System.Drawing.Color.Black
+        Me.RadioButton52.ForeColor = System.Drawing.Color.Black
+        Me.RadioButton53.ForeColor = System.Drawing.Color.Black
+        Me.RadioButton54.ForeColor = System.Drawing.Color.Black
+        Me.RadioButton55.ForeColor = System.Drawing.Color.Black
+        Me.RadioButton56.ForeColor = System.Drawing.Color.Black
+        Me.RadioButton57.ForeColor = System.Drawing.Color.Black
+        Me.RadioButton58.ForeColor = System.Drawing.Color.Black
+        Me.RadioButton59.ForeColor = System.Drawing.Color.Black
+        Me.RadioButton60.ForeColor = System.Drawing.Color.Black
+        Me.RadioButton61.ForeColor = System.Drawing.Color.Black
+        Me.RadioButton62.ForeColor = System.Drawing.Color.Black
+        Me.RadioButton63.ForeColor = System.Drawing.Color.Black
+        Me.RadioButton64.ForeColor = System.Drawing.Color.Black
 
         ' A group box ForeColor colours its caption and becomes the default text colour for any
         ' child without its own. The children here are already set directly, so these lines mainly
@@ -231,6 +257,14 @@ Partial Public Class Test_Red_Tag
         Me.TextBox23.BackColor = System.Drawing.Color.Pink
         Me.TextBox24.BackColor = System.Drawing.Color.Pink
         Me.TextBox25.BackColor = System.Drawing.Color.Pink
+        Me.TextBox26.BackColor = System.Drawing.Color.Pink
+        Me.TextBox27.BackColor = System.Drawing.Color.Pink
+        Me.TextBox28.BackColor = System.Drawing.Color.Pink
+        Me.TextBox29.BackColor = System.Drawing.Color.Pink
+        Me.TextBox30.BackColor = System.Drawing.Color.Pink
+        Me.TextBox31.BackColor = System.Drawing.Color.Pink
+        Me.TextBox32.BackColor = System.Drawing.Color.Pink
+        Me.TextBox33.BackColor = System.Drawing.Color.Pink
 
         Me.RadioButton1.BackColor = System.Drawing.Color.Pink
         Me.RadioButton2.BackColor = System.Drawing.Color.Pink
@@ -282,6 +316,22 @@ Partial Public Class Test_Red_Tag
         Me.RadioButton46.BackColor = System.Drawing.Color.Pink
         Me.RadioButton47.BackColor = System.Drawing.Color.Pink
         Me.RadioButton48.BackColor = System.Drawing.Color.Pink
+        Me.RadioButton49.BackColor = System.Drawing.Color.Pink
+        Me.RadioButton50.BackColor = System.Drawing.Color.Pink
+        Me.RadioButton51.BackColor = System.Drawing.Color.Pink
+        Me.RadioButton52.BackColor = System.Drawing.Color.Pink
+        Me.RadioButton53.BackColor = System.Drawing.Color.Pink
+        Me.RadioButton54.BackColor = System.Drawing.Color.Pink
+        Me.RadioButton55.BackColor = System.Drawing.Color.Pink
+        Me.RadioButton56.BackColor = System.Drawing.Color.Pink
+        Me.RadioButton57.BackColor = System.Drawing.Color.Pink
+        Me.RadioButton58.BackColor = System.Drawing.Color.Pink
+        Me.RadioButton59.BackColor = System.Drawing.Color.Pink
+        Me.RadioButton60.BackColor = System.Drawing.Color.Pink
+        Me.RadioButton61.BackColor = System.Drawing.Color.Pink
+        Me.RadioButton62.BackColor = System.Drawing.Color.Pink
+        Me.RadioButton63.BackColor = System.Drawing.Color.Pink
+        Me.RadioButton64.BackColor = System.Drawing.Color.Pink
 
         ' The radio buttons inside each group box are already pink. This sets the rest of the box,
         ' including the area behind the caption.

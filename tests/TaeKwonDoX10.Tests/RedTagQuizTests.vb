@@ -1,0 +1,29 @@
+''' <summary>
+''' The Red Tag quiz, reached from its study window: all sixteen questions answered right.
+''' </summary>
+Public Class RedTagQuizTests
+
+    Public Sub All_sixteen_right_scores_16_and_Done_stores_it()
+        Dim study = Forms.Red_Tag_Terminology
+        study.Show()
+        study.Button5.PerformClick()
+        Dim quiz = Forms.Test_Red_Tag
+        Expect(True, quiz.Visible, "quiz shown")
+        Expect("Best Score:0/16", quiz.Label2.Text, "best score")
+        Dim radios = {quiz.RadioButton1, quiz.RadioButton6, quiz.RadioButton11, quiz.RadioButton16, quiz.RadioButton18, quiz.RadioButton23,
+                      quiz.RadioButton28, quiz.RadioButton30, quiz.RadioButton34, quiz.RadioButton39, quiz.RadioButton41, quiz.RadioButton48,
+                      quiz.RadioButton51, quiz.RadioButton53, quiz.RadioButton58, quiz.RadioButton64}
+        Dim checks = {quiz.Button1, quiz.Button2, quiz.Button3, quiz.Button4, quiz.Button5, quiz.Button6, quiz.Button7, quiz.Button8,
+                      quiz.Button9, quiz.Button10, quiz.Button11, quiz.Button12, quiz.Button13, quiz.Button14, quiz.Button15, quiz.Button16}
+        Dim results = {quiz.TextBox3, quiz.TextBox4, quiz.TextBox6, quiz.TextBox8, quiz.TextBox10, quiz.TextBox12, quiz.TextBox14, quiz.TextBox16,
+                       quiz.TextBox18, quiz.TextBox20, quiz.TextBox22, quiz.TextBox24, quiz.TextBox26, quiz.TextBox28, quiz.TextBox30, quiz.TextBox32}
+        For i = 0 To 15
+            Answer(radios(i), checks(i))
+            Expect("Correct", results(i).Text, "question " & (i + 1))
+        Next
+        Expect("Current Score:16/16", quiz.Label1.Text, "current score")
+        quiz.Button17.PerformClick()
+        Expect(16, My.Settings.RedTag_Score, "best score stored")
+        Expect(True, quiz.IsDisposed, "quiz closed by Done")
+    End Sub
+End Class
