@@ -1,0 +1,29 @@
+''' <summary>
+''' The Blue Belt quiz, reached from its study window: all sixteen answered right score 16/16, and
+''' Done keeps that as the best score.
+''' </summary>
+Public Class BlueBeltQuizTests
+
+    Public Sub All_right_answers_score_16_and_Done_keeps_the_best()
+        Dim study = Forms.Blue_Belt_Terminology : study.Show()
+        study.Button5.PerformClick()
+        Dim quiz = Forms.Test_Blue_Belt
+        Expect(True, quiz.Visible, "quiz shown")
+        Expect("Best Score:0/16", quiz.Label2.Text, "best score")
+        Dim choices = {quiz.RadioButton2, quiz.RadioButton8, quiz.RadioButton9, quiz.RadioButton15, quiz.RadioButton18, quiz.RadioButton23,
+                       quiz.RadioButton25, quiz.RadioButton32, quiz.RadioButton34, quiz.RadioButton37, quiz.RadioButton44, quiz.RadioButton47,
+                       quiz.RadioButton50, quiz.RadioButton53, quiz.RadioButton59, quiz.RadioButton64}
+        Dim checks = {quiz.Button1, quiz.Button2, quiz.Button3, quiz.Button4, quiz.Button5, quiz.Button6, quiz.Button7, quiz.Button8,
+                      quiz.Button9, quiz.Button10, quiz.Button11, quiz.Button12, quiz.Button13, quiz.Button14, quiz.Button15, quiz.Button16}
+        Dim results = {quiz.TextBox3, quiz.TextBox4, quiz.TextBox6, quiz.TextBox8, quiz.TextBox10, quiz.TextBox12, quiz.TextBox14, quiz.TextBox16,
+                       quiz.TextBox18, quiz.TextBox20, quiz.TextBox22, quiz.TextBox24, quiz.TextBox26, quiz.TextBox28, quiz.TextBox30, quiz.TextBox32}
+        For i = 0 To 15
+            Answer(choices(i), checks(i))
+            Expect("Correct", results(i).Text, "question " & (i + 1))
+        Next
+        Expect("Current Score:16/16", quiz.Label1.Text, "current score")
+        quiz.Button17.PerformClick()
+        Expect(16, Global.Tae_Kwon_Do_X10.My.MySettings.Default.BlueBelt_Score, "best score stored")
+        Expect(True, quiz.IsDisposed, "quiz closed by Done")
+    End Sub
+End Class
