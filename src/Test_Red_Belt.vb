@@ -454,4 +454,286 @@ Partial Public Class Test_Red_Belt
         Button18.ForeColor = System.Drawing.Color.Black
     End Sub
 #End Region
+
+    Dim counter As Integer
+    Dim score As Integer
+    Dim Wrong_Answer1 As Boolean
+    Dim Wrong_Answer2 As Boolean
+    Dim Wrong_Answer3 As Boolean
+    Dim Wrong_Answer4 As Boolean
+    Dim Wrong_Answer5 As Boolean
+    Dim Wrong_Answer6 As Boolean
+    Dim Wrong_Answer7 As Boolean
+    Dim Wrong_Answer8 As Boolean
+    Dim Wrong_Answer9 As Boolean
+    Dim Wrong_Answer10 As Boolean
+    Dim Wrong_Answer11 As Boolean
+    Dim Wrong_Answer12 As Boolean
+
+    ''' <summary>
+    ''' Resets the running count and shows the stored best out of 12, then applies the saved theme:
+    ''' the first flag that is True wins, in the order silver, black, red, pink.
+    ''' </summary>
+    Private Sub Test_Red_Belt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        counter = 0
+        Label2.Text = "Best Score:" & My.Settings.RedBelt_Score & "/12"
+        If My.Settings.Classic_Silver = True Then
+            Classic_silver()
+        ElseIf My.Settings.Default_Black = True Then
+            default_black()
+        ElseIf My.Settings.Pacific_Red = True Then
+            Pacific_Red()
+        ElseIf My.Settings.Pretty_Pink = True Then
+            Pretty_Pink()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The pattern of every Check button: show the right or wrong picture, write Correct or Incorrect,
+    ''' and score only while the question has had no wrong try. A right answer hides the button.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If RadioButton1.Checked = True Then
+            TextBox3.Text = "Correct"
+            PictureBox1.Visible = True
+            PictureBox2.Visible = False
+            Button1.Visible = False
+        Else
+            TextBox3.Text = "Incorrect"
+            PictureBox1.Visible = False
+            PictureBox2.Visible = True
+            Wrong_Answer1 = True
+        End If
+        If Wrong_Answer1 = False Then
+            counter = counter + 1
+            score = counter
+            Label1.Text = "Current Score:" & score & "/12"
+        End If
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If RadioButton7.Checked = True Then
+            TextBox4.Text = "Correct"
+            PictureBox3.Visible = True
+            PictureBox4.Visible = False
+            Button2.Visible = False
+        Else
+            TextBox4.Text = "Incorrect"
+            PictureBox3.Visible = False
+            PictureBox4.Visible = True
+            Wrong_Answer2 = True
+        End If
+        If Wrong_Answer2 = False Then
+            counter = counter + 1
+            score = counter
+            Label1.Text = "Current Score:" & score & "/12"
+        End If
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        If RadioButton12.Checked = True Then
+            TextBox6.Text = "Correct"
+            PictureBox5.Visible = True
+            PictureBox6.Visible = False
+            Button3.Visible = False
+        Else
+            TextBox6.Text = "Incorrect"
+            PictureBox5.Visible = False
+            PictureBox6.Visible = True
+            Wrong_Answer3 = True
+        End If
+        If Wrong_Answer3 = False Then
+            counter = counter + 1
+            score = counter
+            Label1.Text = "Current Score:" & score & "/12"
+        End If
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        If RadioButton14.Checked = True Then
+            TextBox8.Text = "Correct"
+            PictureBox7.Visible = True
+            PictureBox8.Visible = False
+            Button4.Visible = False
+        Else
+            TextBox8.Text = "Incorrect"
+            PictureBox7.Visible = False
+            PictureBox8.Visible = True
+            Wrong_Answer4 = True
+        End If
+        If Wrong_Answer4 = False Then
+            counter = counter + 1
+            score = counter
+            Label1.Text = "Current Score:" & score & "/12"
+        End If
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        If RadioButton17.Checked = True Then
+            TextBox10.Text = "Correct"
+            PictureBox9.Visible = True
+            PictureBox10.Visible = False
+            Button5.Visible = False
+        Else
+            TextBox10.Text = "Incorrect"
+            PictureBox9.Visible = False
+            PictureBox10.Visible = True
+            Wrong_Answer5 = True
+        End If
+        If Wrong_Answer5 = False Then
+            counter = counter + 1
+            score = counter
+            Label1.Text = "Current Score:" & score & "/12"
+        End If
+    End Sub
+
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        If RadioButton23.Checked = True Then
+            TextBox12.Text = "Correct"
+            PictureBox11.Visible = True
+            PictureBox12.Visible = False
+            Button6.Visible = False
+        Else
+            TextBox12.Text = "Incorrect"
+            PictureBox11.Visible = False
+            PictureBox12.Visible = True
+            Wrong_Answer6 = True
+        End If
+        If Wrong_Answer6 = False Then
+            counter = counter + 1
+            score = counter
+            Label1.Text = "Current Score:" & score & "/12"
+        End If
+    End Sub
+
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        If RadioButton26.Checked = True Then
+            TextBox14.Text = "Correct"
+            PictureBox13.Visible = True
+            PictureBox14.Visible = False
+            Button7.Visible = False
+        Else
+            TextBox14.Text = "Incorrect"
+            PictureBox13.Visible = False
+            PictureBox14.Visible = True
+            Wrong_Answer7 = True
+        End If
+        If Wrong_Answer7 = False Then
+            counter = counter + 1
+            score = counter
+            Label1.Text = "Current Score:" & score & "/12"
+        End If
+    End Sub
+
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        If RadioButton32.Checked = True Then
+            TextBox16.Text = "Correct"
+            PictureBox15.Visible = True
+            PictureBox16.Visible = False
+            Button8.Visible = False
+        Else
+            TextBox16.Text = "Incorrect"
+            PictureBox15.Visible = False
+            PictureBox16.Visible = True
+            Wrong_Answer8 = True
+        End If
+        If Wrong_Answer8 = False Then
+            counter = counter + 1
+            score = counter
+            Label1.Text = "Current Score:" & score & "/12"
+        End If
+    End Sub
+
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        If RadioButton35.Checked = True Then
+            TextBox18.Text = "Correct"
+            PictureBox17.Visible = True
+            PictureBox18.Visible = False
+            Button9.Visible = False
+        Else
+            TextBox18.Text = "Incorrect"
+            PictureBox17.Visible = False
+            PictureBox18.Visible = True
+            Wrong_Answer9 = True
+        End If
+        If Wrong_Answer9 = False Then
+            counter = counter + 1
+            score = counter
+            Label1.Text = "Current Score:" & score & "/12"
+        End If
+    End Sub
+
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
+        If RadioButton37.Checked = True Then
+            TextBox20.Text = "Correct"
+            PictureBox19.Visible = True
+            PictureBox20.Visible = False
+            Button10.Visible = False
+        Else
+            TextBox20.Text = "Incorrect"
+            PictureBox19.Visible = False
+            PictureBox20.Visible = True
+            Wrong_Answer10 = True
+        End If
+        If Wrong_Answer10 = False Then
+            counter = counter + 1
+            score = counter
+            Label1.Text = "Current Score:" & score & "/12"
+        End If
+    End Sub
+
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
+        If RadioButton44.Checked = True Then
+            TextBox22.Text = "Correct"
+            PictureBox21.Visible = True
+            PictureBox22.Visible = False
+            Button11.Visible = False
+        Else
+            TextBox22.Text = "Incorrect"
+            PictureBox21.Visible = False
+            PictureBox22.Visible = True
+            Wrong_Answer11 = True
+        End If
+        If Wrong_Answer11 = False Then
+            counter = counter + 1
+            score = counter
+            Label1.Text = "Current Score:" & score & "/12"
+        End If
+    End Sub
+
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+        If RadioButton46.Checked = True Then
+            TextBox24.Text = "Correct"
+            PictureBox23.Visible = True
+            PictureBox24.Visible = False
+            Button12.Visible = False
+        Else
+            TextBox24.Text = "Incorrect"
+            PictureBox23.Visible = False
+            PictureBox24.Visible = True
+            Wrong_Answer12 = True
+        End If
+        If Wrong_Answer12 = False Then
+            counter = counter + 1
+            score = counter
+            Label1.Text = "Current Score:" & score & "/12"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the score as the best when the saved best is not higher, then closes.
+    ''' </summary>
+    Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
+        If My.Settings.RedBelt_Score <= score Then
+            My.Settings.RedBelt_Score = score
+        End If
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Closes without storing the score.
+    ''' </summary>
+    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
+        Me.Close()
+    End Sub
 End Class
