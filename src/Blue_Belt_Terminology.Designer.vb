@@ -257,6 +257,7 @@ Partial Class Blue_Belt_Terminology
         '
         'Button3
         '
+        Me.Button3.BackColor = System.Drawing.SystemColors.Control
         Me.Button3.Location = New System.Drawing.Point(7, 317)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(558, 34)
@@ -317,6 +318,7 @@ Partial Class Blue_Belt_Terminology
         '
         'Button1
         '
+        Me.Button1.BackColor = System.Drawing.SystemColors.Control
         Me.Button1.Location = New System.Drawing.Point(117, 343)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(75, 23)
@@ -326,6 +328,7 @@ Partial Class Blue_Belt_Terminology
         '
         'Button2
         '
+        Me.Button2.BackColor = System.Drawing.SystemColors.Control
         Me.Button2.Location = New System.Drawing.Point(1, 343)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(75, 23)
@@ -335,6 +338,7 @@ Partial Class Blue_Belt_Terminology
         '
         'Button6
         '
+        Me.Button6.BackColor = System.Drawing.SystemColors.Control
         Me.Button6.Location = New System.Drawing.Point(1, 314)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(187, 23)
@@ -344,6 +348,7 @@ Partial Class Blue_Belt_Terminology
         '
         'Button5
         '
+        Me.Button5.BackColor = System.Drawing.SystemColors.Control
         Me.Button5.Location = New System.Drawing.Point(1, 285)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(187, 23)

@@ -41,6 +41,7 @@ Partial Class Form1
         '
         'Button10
         '
+        Me.Button10.BackColor = System.Drawing.SystemColors.Control
         Me.Button10.BackgroundImage = CType(resources.GetObject("Button10.BackgroundImage"), System.Drawing.Image)
         Me.Button10.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Button10.Location = New System.Drawing.Point(40, 372)
@@ -92,6 +93,7 @@ Partial Class Form1
         '
         'Button1
         '
+        Me.Button1.BackColor = System.Drawing.SystemColors.Control
         Me.Button1.Location = New System.Drawing.Point(714, 165)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(57, 42)
@@ -100,6 +102,7 @@ Partial Class Form1
         '
         'Button2
         '
+        Me.Button2.BackColor = System.Drawing.SystemColors.Control
         Me.Button2.Location = New System.Drawing.Point(3, 165)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(57, 42)
@@ -108,6 +111,7 @@ Partial Class Form1
         '
         'Button3
         '
+        Me.Button3.BackColor = System.Drawing.SystemColors.Control
         Me.Button3.Location = New System.Drawing.Point(66, 339)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(210, 23)
@@ -117,6 +121,7 @@ Partial Class Form1
         '
         'Button4
         '
+        Me.Button4.BackColor = System.Drawing.SystemColors.Control
         Me.Button4.Location = New System.Drawing.Point(282, 339)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(210, 23)
@@ -126,6 +131,7 @@ Partial Class Form1
         '
         'Button5
         '
+        Me.Button5.BackColor = System.Drawing.SystemColors.Control
         Me.Button5.Location = New System.Drawing.Point(498, 339)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(210, 23)
@@ -135,6 +141,7 @@ Partial Class Form1
         '
         'Button12
         '
+        Me.Button12.BackColor = System.Drawing.SystemColors.Control
         Me.Button12.BackgroundImage = CType(resources.GetObject("Button12.BackgroundImage"), System.Drawing.Image)
         Me.Button12.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.Button12.Location = New System.Drawing.Point(3, 372)

@@ -308,6 +308,7 @@ Partial Class Test_Black_Tag
         '
         'Button1
         '
+        Me.Button1.BackColor = System.Drawing.SystemColors.Control
         Me.Button1.Location = New System.Drawing.Point(84, 141)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(185, 33)
@@ -397,6 +398,7 @@ Partial Class Test_Black_Tag
         '
         'Button2
         '
+        Me.Button2.BackColor = System.Drawing.SystemColors.Control
         Me.Button2.Location = New System.Drawing.Point(84, 141)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(185, 33)
@@ -486,6 +488,7 @@ Partial Class Test_Black_Tag
         '
         'Button3
         '
+        Me.Button3.BackColor = System.Drawing.SystemColors.Control
         Me.Button3.Location = New System.Drawing.Point(84, 141)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(185, 33)
@@ -575,6 +578,7 @@ Partial Class Test_Black_Tag
         '
         'Button4
         '
+        Me.Button4.BackColor = System.Drawing.SystemColors.Control
         Me.Button4.Location = New System.Drawing.Point(84, 141)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(185, 33)
@@ -664,6 +668,7 @@ Partial Class Test_Black_Tag
         '
         'Button5
         '
+        Me.Button5.BackColor = System.Drawing.SystemColors.Control
         Me.Button5.Location = New System.Drawing.Point(84, 141)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(185, 33)
@@ -753,6 +758,7 @@ Partial Class Test_Black_Tag
         '
         'Button6
         '
+        Me.Button6.BackColor = System.Drawing.SystemColors.Control
         Me.Button6.Location = New System.Drawing.Point(84, 141)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(185, 33)
@@ -842,6 +848,7 @@ Partial Class Test_Black_Tag
         '
         'Button7
         '
+        Me.Button7.BackColor = System.Drawing.SystemColors.Control
         Me.Button7.Location = New System.Drawing.Point(84, 141)
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(185, 33)
@@ -913,6 +920,7 @@ Partial Class Test_Black_Tag
         '
         'Button8
         '
+        Me.Button8.BackColor = System.Drawing.SystemColors.Control
         Me.Button8.Location = New System.Drawing.Point(84, 141)
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(185, 33)
@@ -1002,6 +1010,7 @@ Partial Class Test_Black_Tag
         '
         'Button9
         '
+        Me.Button9.BackColor = System.Drawing.SystemColors.Control
         Me.Button9.Location = New System.Drawing.Point(84, 141)
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(185, 33)
@@ -1091,6 +1100,7 @@ Partial Class Test_Black_Tag
         '
         'Button10
         '
+        Me.Button10.BackColor = System.Drawing.SystemColors.Control
         Me.Button10.Location = New System.Drawing.Point(84, 141)
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(185, 33)
@@ -1180,6 +1190,7 @@ Partial Class Test_Black_Tag
         '
         'Button11
         '
+        Me.Button11.BackColor = System.Drawing.SystemColors.Control
         Me.Button11.Location = New System.Drawing.Point(84, 141)
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(185, 33)
@@ -1269,6 +1280,7 @@ Partial Class Test_Black_Tag
         '
         'Button12
         '
+        Me.Button12.BackColor = System.Drawing.SystemColors.Control
         Me.Button12.Location = New System.Drawing.Point(84, 141)
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(185, 33)
@@ -1277,6 +1289,7 @@ Partial Class Test_Black_Tag
         '
         'Button18
         '
+        Me.Button18.BackColor = System.Drawing.SystemColors.Control
         Me.Button18.Location = New System.Drawing.Point(206, 440)
         Me.Button18.Name = "Button18"
         Me.Button18.Size = New System.Drawing.Size(75, 23)
@@ -1285,6 +1298,7 @@ Partial Class Test_Black_Tag
         '
         'Button17
         '
+        Me.Button17.BackColor = System.Drawing.SystemColors.Control
         Me.Button17.Location = New System.Drawing.Point(307, 440)
         Me.Button17.Name = "Button17"
         Me.Button17.Size = New System.Drawing.Size(75, 23)

@@ -310,6 +310,7 @@ Partial Class Test_Red_Belt
         '
         'Button1
         '
+        Me.Button1.BackColor = System.Drawing.SystemColors.Control
         Me.Button1.Location = New System.Drawing.Point(84, 141)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(185, 33)
@@ -399,6 +400,7 @@ Partial Class Test_Red_Belt
         '
         'Button2
         '
+        Me.Button2.BackColor = System.Drawing.SystemColors.Control
         Me.Button2.Location = New System.Drawing.Point(84, 141)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(185, 33)
@@ -488,6 +490,7 @@ Partial Class Test_Red_Belt
         '
         'Button3
         '
+        Me.Button3.BackColor = System.Drawing.SystemColors.Control
         Me.Button3.Location = New System.Drawing.Point(84, 141)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(185, 33)
@@ -577,6 +580,7 @@ Partial Class Test_Red_Belt
         '
         'Button4
         '
+        Me.Button4.BackColor = System.Drawing.SystemColors.Control
         Me.Button4.Location = New System.Drawing.Point(84, 141)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(185, 33)
@@ -666,6 +670,7 @@ Partial Class Test_Red_Belt
         '
         'Button5
         '
+        Me.Button5.BackColor = System.Drawing.SystemColors.Control
         Me.Button5.Location = New System.Drawing.Point(84, 141)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(185, 33)
@@ -755,6 +760,7 @@ Partial Class Test_Red_Belt
         '
         'Button6
         '
+        Me.Button6.BackColor = System.Drawing.SystemColors.Control
         Me.Button6.Location = New System.Drawing.Point(84, 141)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(185, 33)
@@ -844,6 +850,7 @@ Partial Class Test_Red_Belt
         '
         'Button7
         '
+        Me.Button7.BackColor = System.Drawing.SystemColors.Control
         Me.Button7.Location = New System.Drawing.Point(84, 141)
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(185, 33)
@@ -933,6 +940,7 @@ Partial Class Test_Red_Belt
         '
         'Button8
         '
+        Me.Button8.BackColor = System.Drawing.SystemColors.Control
         Me.Button8.Location = New System.Drawing.Point(84, 141)
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(185, 33)
@@ -1022,6 +1030,7 @@ Partial Class Test_Red_Belt
         '
         'Button9
         '
+        Me.Button9.BackColor = System.Drawing.SystemColors.Control
         Me.Button9.Location = New System.Drawing.Point(84, 141)
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(185, 33)
@@ -1111,6 +1120,7 @@ Partial Class Test_Red_Belt
         '
         'Button10
         '
+        Me.Button10.BackColor = System.Drawing.SystemColors.Control
         Me.Button10.Location = New System.Drawing.Point(84, 141)
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(185, 33)
@@ -1200,6 +1210,7 @@ Partial Class Test_Red_Belt
         '
         'Button11
         '
+        Me.Button11.BackColor = System.Drawing.SystemColors.Control
         Me.Button11.Location = New System.Drawing.Point(84, 141)
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(185, 33)
@@ -1289,6 +1300,7 @@ Partial Class Test_Red_Belt
         '
         'Button12
         '
+        Me.Button12.BackColor = System.Drawing.SystemColors.Control
         Me.Button12.Location = New System.Drawing.Point(84, 141)
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(185, 33)
@@ -1297,6 +1309,7 @@ Partial Class Test_Red_Belt
         '
         'Button18
         '
+        Me.Button18.BackColor = System.Drawing.SystemColors.Control
         Me.Button18.Location = New System.Drawing.Point(206, 440)
         Me.Button18.Name = "Button18"
         Me.Button18.Size = New System.Drawing.Size(75, 23)
@@ -1305,6 +1318,7 @@ Partial Class Test_Red_Belt
         '
         'Button17
         '
+        Me.Button17.BackColor = System.Drawing.SystemColors.Control
         Me.Button17.Location = New System.Drawing.Point(307, 440)
         Me.Button17.Name = "Button17"
         Me.Button17.Size = New System.Drawing.Size(75, 23)

@@ -385,6 +385,7 @@ Partial Class Test_Red_Tag
         '
         'Button1
         '
+        Me.Button1.BackColor = System.Drawing.SystemColors.Control
         Me.Button1.Location = New System.Drawing.Point(84, 141)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(185, 33)
@@ -474,6 +475,7 @@ Partial Class Test_Red_Tag
         '
         'Button2
         '
+        Me.Button2.BackColor = System.Drawing.SystemColors.Control
         Me.Button2.Location = New System.Drawing.Point(84, 141)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(185, 33)
@@ -563,6 +565,7 @@ Partial Class Test_Red_Tag
         '
         'Button3
         '
+        Me.Button3.BackColor = System.Drawing.SystemColors.Control
         Me.Button3.Location = New System.Drawing.Point(84, 141)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(185, 33)
@@ -652,6 +655,7 @@ Partial Class Test_Red_Tag
         '
         'Button4
         '
+        Me.Button4.BackColor = System.Drawing.SystemColors.Control
         Me.Button4.Location = New System.Drawing.Point(84, 141)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(185, 33)
@@ -741,6 +745,7 @@ Partial Class Test_Red_Tag
         '
         'Button5
         '
+        Me.Button5.BackColor = System.Drawing.SystemColors.Control
         Me.Button5.Location = New System.Drawing.Point(84, 141)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(185, 33)
@@ -830,6 +835,7 @@ Partial Class Test_Red_Tag
         '
         'Button6
         '
+        Me.Button6.BackColor = System.Drawing.SystemColors.Control
         Me.Button6.Location = New System.Drawing.Point(84, 141)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(185, 33)
@@ -919,6 +925,7 @@ Partial Class Test_Red_Tag
         '
         'Button7
         '
+        Me.Button7.BackColor = System.Drawing.SystemColors.Control
         Me.Button7.Location = New System.Drawing.Point(84, 141)
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(185, 33)
@@ -1008,6 +1015,7 @@ Partial Class Test_Red_Tag
         '
         'Button8
         '
+        Me.Button8.BackColor = System.Drawing.SystemColors.Control
         Me.Button8.Location = New System.Drawing.Point(84, 141)
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(185, 33)
@@ -1097,6 +1105,7 @@ Partial Class Test_Red_Tag
         '
         'Button9
         '
+        Me.Button9.BackColor = System.Drawing.SystemColors.Control
         Me.Button9.Location = New System.Drawing.Point(84, 141)
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(185, 33)
@@ -1186,6 +1195,7 @@ Partial Class Test_Red_Tag
         '
         'Button10
         '
+        Me.Button10.BackColor = System.Drawing.SystemColors.Control
         Me.Button10.Location = New System.Drawing.Point(84, 141)
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(185, 33)
@@ -1275,6 +1285,7 @@ Partial Class Test_Red_Tag
         '
         'Button11
         '
+        Me.Button11.BackColor = System.Drawing.SystemColors.Control
         Me.Button11.Location = New System.Drawing.Point(84, 141)
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(185, 33)
@@ -1364,6 +1375,7 @@ Partial Class Test_Red_Tag
         '
         'Button12
         '
+        Me.Button12.BackColor = System.Drawing.SystemColors.Control
         Me.Button12.Location = New System.Drawing.Point(84, 141)
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(185, 33)
@@ -1436,6 +1448,7 @@ Partial Class Test_Red_Tag
         '
         'Button13
         '
+        Me.Button13.BackColor = System.Drawing.SystemColors.Control
         Me.Button13.Location = New System.Drawing.Point(90, 515)
         Me.Button13.Name = "Button13"
         Me.Button13.Size = New System.Drawing.Size(185, 33)
@@ -1508,6 +1521,7 @@ Partial Class Test_Red_Tag
         '
         'Button14
         '
+        Me.Button14.BackColor = System.Drawing.SystemColors.Control
         Me.Button14.Location = New System.Drawing.Point(384, 515)
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(185, 33)
@@ -1580,6 +1594,7 @@ Partial Class Test_Red_Tag
         '
         'Button15
         '
+        Me.Button15.BackColor = System.Drawing.SystemColors.Control
         Me.Button15.Location = New System.Drawing.Point(90, 515)
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(185, 33)
@@ -1652,6 +1667,7 @@ Partial Class Test_Red_Tag
         '
         'Button16
         '
+        Me.Button16.BackColor = System.Drawing.SystemColors.Control
         Me.Button16.Location = New System.Drawing.Point(384, 515)
         Me.Button16.Name = "Button16"
         Me.Button16.Size = New System.Drawing.Size(185, 33)
@@ -1660,6 +1676,7 @@ Partial Class Test_Red_Tag
         '
         'Button18
         '
+        Me.Button18.BackColor = System.Drawing.SystemColors.Control
         Me.Button18.Location = New System.Drawing.Point(206, 440)
         Me.Button18.Name = "Button18"
         Me.Button18.Size = New System.Drawing.Size(75, 23)
@@ -1668,6 +1685,7 @@ Partial Class Test_Red_Tag
         '
         'Button17
         '
+        Me.Button17.BackColor = System.Drawing.SystemColors.Control
         Me.Button17.Location = New System.Drawing.Point(307, 440)
         Me.Button17.Name = "Button17"
         Me.Button17.Size = New System.Drawing.Size(75, 23)

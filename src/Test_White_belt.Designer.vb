@@ -371,6 +371,7 @@ Partial Class Test_White_belt
         '
         'Button1
         '
+        Me.Button1.BackColor = System.Drawing.SystemColors.Control
         Me.Button1.Location = New System.Drawing.Point(84, 141)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(185, 33)
@@ -460,6 +461,7 @@ Partial Class Test_White_belt
         '
         'Button2
         '
+        Me.Button2.BackColor = System.Drawing.SystemColors.Control
         Me.Button2.Location = New System.Drawing.Point(84, 141)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(185, 33)
@@ -549,6 +551,7 @@ Partial Class Test_White_belt
         '
         'Button3
         '
+        Me.Button3.BackColor = System.Drawing.SystemColors.Control
         Me.Button3.Location = New System.Drawing.Point(84, 141)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(185, 33)
@@ -638,6 +641,7 @@ Partial Class Test_White_belt
         '
         'Button4
         '
+        Me.Button4.BackColor = System.Drawing.SystemColors.Control
         Me.Button4.Location = New System.Drawing.Point(84, 141)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(185, 33)
@@ -727,6 +731,7 @@ Partial Class Test_White_belt
         '
         'Button5
         '
+        Me.Button5.BackColor = System.Drawing.SystemColors.Control
         Me.Button5.Location = New System.Drawing.Point(84, 141)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(185, 33)
@@ -816,6 +821,7 @@ Partial Class Test_White_belt
         '
         'Button6
         '
+        Me.Button6.BackColor = System.Drawing.SystemColors.Control
         Me.Button6.Location = New System.Drawing.Point(84, 141)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(185, 33)
@@ -905,6 +911,7 @@ Partial Class Test_White_belt
         '
         'Button7
         '
+        Me.Button7.BackColor = System.Drawing.SystemColors.Control
         Me.Button7.Location = New System.Drawing.Point(84, 141)
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(185, 33)
@@ -994,6 +1001,7 @@ Partial Class Test_White_belt
         '
         'Button8
         '
+        Me.Button8.BackColor = System.Drawing.SystemColors.Control
         Me.Button8.Location = New System.Drawing.Point(84, 141)
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(185, 33)
@@ -1083,6 +1091,7 @@ Partial Class Test_White_belt
         '
         'Button9
         '
+        Me.Button9.BackColor = System.Drawing.SystemColors.Control
         Me.Button9.Location = New System.Drawing.Point(84, 141)
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(185, 33)
@@ -1172,6 +1181,7 @@ Partial Class Test_White_belt
         '
         'Button10
         '
+        Me.Button10.BackColor = System.Drawing.SystemColors.Control
         Me.Button10.Location = New System.Drawing.Point(84, 141)
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(185, 33)
@@ -1261,6 +1271,7 @@ Partial Class Test_White_belt
         '
         'Button11
         '
+        Me.Button11.BackColor = System.Drawing.SystemColors.Control
         Me.Button11.Location = New System.Drawing.Point(84, 141)
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(185, 33)
@@ -1350,6 +1361,7 @@ Partial Class Test_White_belt
         '
         'Button12
         '
+        Me.Button12.BackColor = System.Drawing.SystemColors.Control
         Me.Button12.Location = New System.Drawing.Point(84, 141)
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(185, 33)
@@ -1439,6 +1451,7 @@ Partial Class Test_White_belt
         '
         'Button13
         '
+        Me.Button13.BackColor = System.Drawing.SystemColors.Control
         Me.Button13.Location = New System.Drawing.Point(84, 141)
         Me.Button13.Name = "Button13"
         Me.Button13.Size = New System.Drawing.Size(185, 33)
@@ -1528,6 +1541,7 @@ Partial Class Test_White_belt
         '
         'Button14
         '
+        Me.Button14.BackColor = System.Drawing.SystemColors.Control
         Me.Button14.Location = New System.Drawing.Point(84, 141)
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(185, 33)
@@ -1617,6 +1631,7 @@ Partial Class Test_White_belt
         '
         'Button15
         '
+        Me.Button15.BackColor = System.Drawing.SystemColors.Control
         Me.Button15.Location = New System.Drawing.Point(84, 141)
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(185, 33)
@@ -1706,6 +1721,7 @@ Partial Class Test_White_belt
         '
         'Button16
         '
+        Me.Button16.BackColor = System.Drawing.SystemColors.Control
         Me.Button16.Location = New System.Drawing.Point(84, 141)
         Me.Button16.Name = "Button16"
         Me.Button16.Size = New System.Drawing.Size(185, 33)
@@ -1714,6 +1730,7 @@ Partial Class Test_White_belt
         '
         'Button18
         '
+        Me.Button18.BackColor = System.Drawing.SystemColors.Control
         Me.Button18.Location = New System.Drawing.Point(206, 440)
         Me.Button18.Name = "Button18"
         Me.Button18.Size = New System.Drawing.Size(75, 23)
@@ -1722,6 +1739,7 @@ Partial Class Test_White_belt
         '
         'Button17
         '
+        Me.Button17.BackColor = System.Drawing.SystemColors.Control
         Me.Button17.Location = New System.Drawing.Point(307, 440)
         Me.Button17.Name = "Button17"
         Me.Button17.Size = New System.Drawing.Size(75, 23)

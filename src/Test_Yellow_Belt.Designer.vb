@@ -235,6 +235,7 @@ Partial Class Test_Yellow_Belt
         '
         'Button18
         '
+        Me.Button18.BackColor = System.Drawing.SystemColors.Control
         Me.Button18.Location = New System.Drawing.Point(206, 440)
         Me.Button18.Name = "Button18"
         Me.Button18.Size = New System.Drawing.Size(75, 23)
@@ -244,6 +245,7 @@ Partial Class Test_Yellow_Belt
         '
         'Button17
         '
+        Me.Button17.BackColor = System.Drawing.SystemColors.Control
         Me.Button17.Location = New System.Drawing.Point(307, 440)
         Me.Button17.Name = "Button17"
         Me.Button17.Size = New System.Drawing.Size(75, 23)
@@ -346,6 +348,7 @@ Partial Class Test_Yellow_Belt
         '
         'Button4
         '
+        Me.Button4.BackColor = System.Drawing.SystemColors.Control
         Me.Button4.Location = New System.Drawing.Point(84, 132)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(185, 33)
@@ -454,6 +457,7 @@ Partial Class Test_Yellow_Belt
         '
         'Button3
         '
+        Me.Button3.BackColor = System.Drawing.SystemColors.Control
         Me.Button3.Location = New System.Drawing.Point(84, 132)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(185, 33)
@@ -562,6 +566,7 @@ Partial Class Test_Yellow_Belt
         '
         'Button2
         '
+        Me.Button2.BackColor = System.Drawing.SystemColors.Control
         Me.Button2.Location = New System.Drawing.Point(84, 132)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(185, 33)
@@ -670,6 +675,7 @@ Partial Class Test_Yellow_Belt
         '
         'Button1
         '
+        Me.Button1.BackColor = System.Drawing.SystemColors.Control
         Me.Button1.Location = New System.Drawing.Point(84, 132)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(185, 33)
@@ -791,6 +797,7 @@ Partial Class Test_Yellow_Belt
         '
         'Button8
         '
+        Me.Button8.BackColor = System.Drawing.SystemColors.Control
         Me.Button8.Location = New System.Drawing.Point(84, 132)
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(185, 33)
@@ -899,6 +906,7 @@ Partial Class Test_Yellow_Belt
         '
         'Button7
         '
+        Me.Button7.BackColor = System.Drawing.SystemColors.Control
         Me.Button7.Location = New System.Drawing.Point(84, 132)
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(185, 33)
@@ -1007,6 +1015,7 @@ Partial Class Test_Yellow_Belt
         '
         'Button6
         '
+        Me.Button6.BackColor = System.Drawing.SystemColors.Control
         Me.Button6.Location = New System.Drawing.Point(84, 132)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(185, 33)
@@ -1115,6 +1124,7 @@ Partial Class Test_Yellow_Belt
         '
         'Button5
         '
+        Me.Button5.BackColor = System.Drawing.SystemColors.Control
         Me.Button5.Location = New System.Drawing.Point(84, 132)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(185, 33)
@@ -1236,6 +1246,7 @@ Partial Class Test_Yellow_Belt
         '
         'Button12
         '
+        Me.Button12.BackColor = System.Drawing.SystemColors.Control
         Me.Button12.Location = New System.Drawing.Point(84, 132)
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(185, 33)
@@ -1344,6 +1355,7 @@ Partial Class Test_Yellow_Belt
         '
         'Button11
         '
+        Me.Button11.BackColor = System.Drawing.SystemColors.Control
         Me.Button11.Location = New System.Drawing.Point(84, 132)
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(185, 33)
@@ -1452,6 +1464,7 @@ Partial Class Test_Yellow_Belt
         '
         'Button10
         '
+        Me.Button10.BackColor = System.Drawing.SystemColors.Control
         Me.Button10.Location = New System.Drawing.Point(84, 132)
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(185, 33)
@@ -1560,6 +1573,7 @@ Partial Class Test_Yellow_Belt
         '
         'Button9
         '
+        Me.Button9.BackColor = System.Drawing.SystemColors.Control
         Me.Button9.Location = New System.Drawing.Point(84, 132)
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(185, 33)
@@ -1681,6 +1695,7 @@ Partial Class Test_Yellow_Belt
         '
         'Button16
         '
+        Me.Button16.BackColor = System.Drawing.SystemColors.Control
         Me.Button16.Location = New System.Drawing.Point(84, 132)
         Me.Button16.Name = "Button16"
         Me.Button16.Size = New System.Drawing.Size(185, 33)
@@ -1789,6 +1804,7 @@ Partial Class Test_Yellow_Belt
         '
         'Button15
         '
+        Me.Button15.BackColor = System.Drawing.SystemColors.Control
         Me.Button15.Location = New System.Drawing.Point(84, 132)
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(185, 33)
@@ -1897,6 +1913,7 @@ Partial Class Test_Yellow_Belt
         '
         'Button14
         '
+        Me.Button14.BackColor = System.Drawing.SystemColors.Control
         Me.Button14.Location = New System.Drawing.Point(84, 132)
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(185, 33)
@@ -2004,6 +2021,7 @@ Partial Class Test_Yellow_Belt
         '
         'Button13
         '
+        Me.Button13.BackColor = System.Drawing.SystemColors.Control
         Me.Button13.Location = New System.Drawing.Point(84, 132)
         Me.Button13.Name = "Button13"
         Me.Button13.Size = New System.Drawing.Size(185, 33)

@@ -174,6 +174,7 @@ Partial Class Yellow_Belt_Terminology
         '
         'Button5
         '
+        Me.Button5.BackColor = System.Drawing.SystemColors.Control
         Me.Button5.Location = New System.Drawing.Point(1, 285)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(187, 23)
@@ -182,6 +183,7 @@ Partial Class Yellow_Belt_Terminology
         '
         'Button6
         '
+        Me.Button6.BackColor = System.Drawing.SystemColors.Control
         Me.Button6.Location = New System.Drawing.Point(1, 314)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(187, 23)
@@ -190,6 +192,7 @@ Partial Class Yellow_Belt_Terminology
         '
         'Button1
         '
+        Me.Button1.BackColor = System.Drawing.SystemColors.Control
         Me.Button1.Location = New System.Drawing.Point(1, 343)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(187, 23)
