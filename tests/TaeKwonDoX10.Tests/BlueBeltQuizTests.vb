@@ -17,11 +17,7 @@ Public Class BlueBeltQuizTests
                       quiz.Button9, quiz.Button10, quiz.Button11, quiz.Button12, quiz.Button13, quiz.Button14, quiz.Button15, quiz.Button16}
         Dim results = {quiz.TextBox3, quiz.TextBox4, quiz.TextBox6, quiz.TextBox8, quiz.TextBox10, quiz.TextBox12, quiz.TextBox14, quiz.TextBox16,
                        quiz.TextBox18, quiz.TextBox20, quiz.TextBox22, quiz.TextBox24, quiz.TextBox26, quiz.TextBox28, quiz.TextBox30, quiz.TextBox32}
-        For i = 0 To 15
-            Answer(choices(i), checks(i))
-            Expect("Correct", results(i).Text, "question " & (i + 1))
-        Next
-        Expect("Current Score:16/16", quiz.Label1.Text, "current score")
+        AnswerAllRight(choices, checks, results, quiz.Label1, "Current Score:16/16")
         quiz.Button17.PerformClick()
         Expect(16, Global.Tae_Kwon_Do_X10.My.MySettings.Default.BlueBelt_Score, "best score stored")
         Expect(True, quiz.IsDisposed, "quiz closed by Done")

@@ -16,11 +16,7 @@ Public Class RedBeltQuizTests
                                   quiz.Button7, quiz.Button8, quiz.Button9, quiz.Button10, quiz.Button11, quiz.Button12}
         Dim results As TextBox() = {quiz.TextBox3, quiz.TextBox4, quiz.TextBox6, quiz.TextBox8, quiz.TextBox10, quiz.TextBox12,
                                     quiz.TextBox14, quiz.TextBox16, quiz.TextBox18, quiz.TextBox20, quiz.TextBox22, quiz.TextBox24}
-        For i As Integer = 0 To 11
-            Answer(rights(i), checks(i))
-            Expect("Correct", results(i).Text, "question " & (i + 1))
-        Next
-        Expect("Current Score:12/12", quiz.Label1.Text, "current score")
+        AnswerAllRight(rights, checks, results, quiz.Label1, "Current Score:12/12")
         quiz.Button17.PerformClick()
         Expect(12, My.Settings.RedBelt_Score, "stored best")
         Expect(True, quiz.IsDisposed, "quiz closed by Done")

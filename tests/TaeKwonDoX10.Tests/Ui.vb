@@ -41,6 +41,18 @@ Module Ui
     End Sub
 
     ''' <summary>
+    ''' Answers every question of a quiz right, in order, expecting Correct in each result box, then
+    ''' expects the full score in the current-score label.
+    ''' </summary>
+    Sub AnswerAllRight(ByVal rights As RadioButton(), ByVal checks As Button(), ByVal results As TextBox(), ByVal current As Label, ByVal fullScore As String)
+        For i As Integer = 0 To rights.Length - 1
+            Answer(rights(i), checks(i))
+            Expect("Correct", results(i).Text, "question " & (i + 1))
+        Next
+        Expect(fullScore, current.Text, "current score")
+    End Sub
+
+    ''' <summary>
     ''' Runs the action and tells whether it showed the window (a default instance, looked up anew
     ''' each time, as the program does); a window that it shows is closed
     ''' again as soon as it is up, so a modal one returns control to the test.
