@@ -101,8 +101,8 @@ Partial Public Class Test_Red_Tag
         ' control added to the form keeps its old colours until it is added to every list that
         ' applies to it, for both ForeColor and BackColor. The order of the assignments does not
         ' matter, because each one sets a single property on a single control.
-        ' Questions 13 to 16 sit straight on their tab pages and add TextBox26 to TextBox33 and
-        ' RadioButton49 to RadioButton64 to the text box and radio button lists.
+        ' Questions 13 to 16 add TextBox26 to TextBox33, RadioButton49 to RadioButton64 and
+        ' GroupBox13 to GroupBox16 to the text box, radio button and group box lists.
         Me.TextBox1.ForeColor = System.Drawing.Color.Black
         Me.TextBox2.ForeColor = System.Drawing.Color.Black
         Me.TextBox3.ForeColor = System.Drawing.Color.Black
@@ -221,6 +221,10 @@ Partial Public Class Test_Red_Tag
         Me.GroupBox10.ForeColor = System.Drawing.Color.Black
         Me.GroupBox11.ForeColor = System.Drawing.Color.Black
         Me.GroupBox12.ForeColor = System.Drawing.Color.Black
+        Me.GroupBox13.ForeColor = System.Drawing.Color.Black
+        Me.GroupBox14.ForeColor = System.Drawing.Color.Black
+        Me.GroupBox15.ForeColor = System.Drawing.Color.Black
+        Me.GroupBox16.ForeColor = System.Drawing.Color.Black
 
 
         ' Labels get both colours. Their background then matches the pink even if a different
@@ -347,6 +351,10 @@ Partial Public Class Test_Red_Tag
         Me.GroupBox10.BackColor = System.Drawing.Color.Pink
         Me.GroupBox11.BackColor = System.Drawing.Color.Pink
         Me.GroupBox12.BackColor = System.Drawing.Color.Pink
+        Me.GroupBox13.BackColor = System.Drawing.Color.Pink
+        Me.GroupBox14.BackColor = System.Drawing.Color.Pink
+        Me.GroupBox15.BackColor = System.Drawing.Color.Pink
+        Me.GroupBox16.BackColor = System.Drawing.Color.Pink
 
         ' Buttons get only a text colour. Their background is left unchanged, so the black text
         ' sits on each button's own face rather than on pink.

@@ -148,6 +148,7 @@ Partial Class Test_Red_Tag
         Me.PictureBox23 = New System.Windows.Forms.PictureBox()
         Me.PictureBox24 = New System.Windows.Forms.PictureBox()
         Me.Button12 = New System.Windows.Forms.Button()
+        Me.GroupBox13 = New System.Windows.Forms.GroupBox()
         Me.TextBox27 = New System.Windows.Forms.TextBox()
         Me.RadioButton49 = New System.Windows.Forms.RadioButton()
         Me.RadioButton50 = New System.Windows.Forms.RadioButton()
@@ -157,6 +158,7 @@ Partial Class Test_Red_Tag
         Me.PictureBox25 = New System.Windows.Forms.PictureBox()
         Me.PictureBox26 = New System.Windows.Forms.PictureBox()
         Me.Button13 = New System.Windows.Forms.Button()
+        Me.GroupBox14 = New System.Windows.Forms.GroupBox()
         Me.TextBox29 = New System.Windows.Forms.TextBox()
         Me.RadioButton53 = New System.Windows.Forms.RadioButton()
         Me.RadioButton54 = New System.Windows.Forms.RadioButton()
@@ -166,6 +168,7 @@ Partial Class Test_Red_Tag
         Me.PictureBox27 = New System.Windows.Forms.PictureBox()
         Me.PictureBox28 = New System.Windows.Forms.PictureBox()
         Me.Button14 = New System.Windows.Forms.Button()
+        Me.GroupBox15 = New System.Windows.Forms.GroupBox()
         Me.TextBox31 = New System.Windows.Forms.TextBox()
         Me.RadioButton57 = New System.Windows.Forms.RadioButton()
         Me.RadioButton58 = New System.Windows.Forms.RadioButton()
@@ -175,6 +178,7 @@ Partial Class Test_Red_Tag
         Me.PictureBox29 = New System.Windows.Forms.PictureBox()
         Me.PictureBox30 = New System.Windows.Forms.PictureBox()
         Me.Button15 = New System.Windows.Forms.Button()
+        Me.GroupBox16 = New System.Windows.Forms.GroupBox()
         Me.TextBox33 = New System.Windows.Forms.TextBox()
         Me.RadioButton61 = New System.Windows.Forms.RadioButton()
         Me.RadioButton62 = New System.Windows.Forms.RadioButton()
@@ -204,6 +208,10 @@ Partial Class Test_Red_Tag
         Me.GroupBox10.SuspendLayout()
         Me.GroupBox11.SuspendLayout()
         Me.GroupBox12.SuspendLayout()
+        Me.GroupBox13.SuspendLayout()
+        Me.GroupBox14.SuspendLayout()
+        Me.GroupBox15.SuspendLayout()
+        Me.GroupBox16.SuspendLayout()
         Me.SuspendLayout()
         '
         'TextBox1
@@ -244,24 +252,8 @@ Partial Class Test_Red_Tag
         Me.TabPage3.Controls.Add(Me.GroupBox6)
         Me.TabPage3.Controls.Add(Me.GroupBox7)
         Me.TabPage3.Controls.Add(Me.GroupBox8)
-        Me.TabPage3.Controls.Add(Me.TextBox27)
-        Me.TabPage3.Controls.Add(Me.RadioButton49)
-        Me.TabPage3.Controls.Add(Me.RadioButton50)
-        Me.TabPage3.Controls.Add(Me.RadioButton51)
-        Me.TabPage3.Controls.Add(Me.RadioButton52)
-        Me.TabPage3.Controls.Add(Me.TextBox26)
-        Me.TabPage3.Controls.Add(Me.PictureBox25)
-        Me.TabPage3.Controls.Add(Me.PictureBox26)
-        Me.TabPage3.Controls.Add(Me.Button13)
-        Me.TabPage3.Controls.Add(Me.TextBox29)
-        Me.TabPage3.Controls.Add(Me.RadioButton53)
-        Me.TabPage3.Controls.Add(Me.RadioButton54)
-        Me.TabPage3.Controls.Add(Me.RadioButton55)
-        Me.TabPage3.Controls.Add(Me.RadioButton56)
-        Me.TabPage3.Controls.Add(Me.TextBox28)
-        Me.TabPage3.Controls.Add(Me.PictureBox27)
-        Me.TabPage3.Controls.Add(Me.PictureBox28)
-        Me.TabPage3.Controls.Add(Me.Button14)
+        Me.TabPage3.Controls.Add(Me.GroupBox13)
+        Me.TabPage3.Controls.Add(Me.GroupBox14)
         Me.TabPage3.Location = New System.Drawing.Point(4, 22)
         Me.TabPage3.Name = "TabPage3"
         Me.TabPage3.Padding = New System.Windows.Forms.Padding(3)
@@ -276,24 +268,8 @@ Partial Class Test_Red_Tag
         Me.TabPage4.Controls.Add(Me.GroupBox10)
         Me.TabPage4.Controls.Add(Me.GroupBox11)
         Me.TabPage4.Controls.Add(Me.GroupBox12)
-        Me.TabPage4.Controls.Add(Me.TextBox31)
-        Me.TabPage4.Controls.Add(Me.RadioButton57)
-        Me.TabPage4.Controls.Add(Me.RadioButton58)
-        Me.TabPage4.Controls.Add(Me.RadioButton59)
-        Me.TabPage4.Controls.Add(Me.RadioButton60)
-        Me.TabPage4.Controls.Add(Me.TextBox30)
-        Me.TabPage4.Controls.Add(Me.PictureBox29)
-        Me.TabPage4.Controls.Add(Me.PictureBox30)
-        Me.TabPage4.Controls.Add(Me.Button15)
-        Me.TabPage4.Controls.Add(Me.TextBox33)
-        Me.TabPage4.Controls.Add(Me.RadioButton61)
-        Me.TabPage4.Controls.Add(Me.RadioButton62)
-        Me.TabPage4.Controls.Add(Me.RadioButton63)
-        Me.TabPage4.Controls.Add(Me.RadioButton64)
-        Me.TabPage4.Controls.Add(Me.TextBox32)
-        Me.TabPage4.Controls.Add(Me.PictureBox31)
-        Me.TabPage4.Controls.Add(Me.PictureBox32)
-        Me.TabPage4.Controls.Add(Me.Button16)
+        Me.TabPage4.Controls.Add(Me.GroupBox15)
+        Me.TabPage4.Controls.Add(Me.GroupBox16)
         Me.TabPage4.Location = New System.Drawing.Point(4, 22)
         Me.TabPage4.Name = "TabPage4"
         Me.TabPage4.Padding = New System.Windows.Forms.Padding(3)
@@ -1382,9 +1358,26 @@ Partial Class Test_Red_Tag
         Me.Button12.Text = "Check"
         Me.Button12.UseVisualStyleBackColor = True
         '
+        'GroupBox13
+        '
+        Me.GroupBox13.Controls.Add(Me.TextBox27)
+        Me.GroupBox13.Controls.Add(Me.RadioButton49)
+        Me.GroupBox13.Controls.Add(Me.RadioButton50)
+        Me.GroupBox13.Controls.Add(Me.RadioButton51)
+        Me.GroupBox13.Controls.Add(Me.RadioButton52)
+        Me.GroupBox13.Controls.Add(Me.TextBox26)
+        Me.GroupBox13.Controls.Add(Me.PictureBox25)
+        Me.GroupBox13.Controls.Add(Me.PictureBox26)
+        Me.GroupBox13.Controls.Add(Me.Button13)
+        Me.GroupBox13.Location = New System.Drawing.Point(6, 374)
+        Me.GroupBox13.Name = "GroupBox13"
+        Me.GroupBox13.Size = New System.Drawing.Size(274, 178)
+        Me.GroupBox13.TabStop = False
+        Me.GroupBox13.Text = "Question 5"
+        '
         'TextBox27
         '
-        Me.TextBox27.Location = New System.Drawing.Point(12, 390)
+        Me.TextBox27.Location = New System.Drawing.Point(6, 16)
         Me.TextBox27.Multiline = True
         Me.TextBox27.Name = "TextBox27"
         Me.TextBox27.ReadOnly = True
@@ -1393,7 +1386,7 @@ Partial Class Test_Red_Tag
         '
         'RadioButton49
         '
-        Me.RadioButton49.Location = New System.Drawing.Point(12, 421)
+        Me.RadioButton49.Location = New System.Drawing.Point(6, 47)
         Me.RadioButton49.Name = "RadioButton49"
         Me.RadioButton49.Size = New System.Drawing.Size(263, 17)
         Me.RadioButton49.Text = "The 7th century"
@@ -1401,7 +1394,7 @@ Partial Class Test_Red_Tag
         '
         'RadioButton50
         '
-        Me.RadioButton50.Location = New System.Drawing.Point(12, 438)
+        Me.RadioButton50.Location = New System.Drawing.Point(6, 64)
         Me.RadioButton50.Name = "RadioButton50"
         Me.RadioButton50.Size = New System.Drawing.Size(263, 17)
         Me.RadioButton50.Text = "The 14th century"
@@ -1409,7 +1402,7 @@ Partial Class Test_Red_Tag
         '
         'RadioButton51
         '
-        Me.RadioButton51.Location = New System.Drawing.Point(12, 455)
+        Me.RadioButton51.Location = New System.Drawing.Point(6, 81)
         Me.RadioButton51.Name = "RadioButton51"
         Me.RadioButton51.Size = New System.Drawing.Size(263, 17)
         Me.RadioButton51.Text = "The 16th century"
@@ -1417,7 +1410,7 @@ Partial Class Test_Red_Tag
         '
         'RadioButton52
         '
-        Me.RadioButton52.Location = New System.Drawing.Point(12, 472)
+        Me.RadioButton52.Location = New System.Drawing.Point(6, 98)
         Me.RadioButton52.Name = "RadioButton52"
         Me.RadioButton52.Size = New System.Drawing.Size(263, 17)
         Me.RadioButton52.Text = "The 19th century"
@@ -1425,14 +1418,14 @@ Partial Class Test_Red_Tag
         '
         'TextBox26
         '
-        Me.TextBox26.Location = New System.Drawing.Point(12, 492)
+        Me.TextBox26.Location = New System.Drawing.Point(6, 118)
         Me.TextBox26.Name = "TextBox26"
         Me.TextBox26.ReadOnly = True
         Me.TextBox26.Size = New System.Drawing.Size(263, 20)
         '
         'PictureBox25
         '
-        Me.PictureBox25.Location = New System.Drawing.Point(12, 515)
+        Me.PictureBox25.Location = New System.Drawing.Point(6, 141)
         Me.PictureBox25.Name = "PictureBox25"
         Me.PictureBox25.Size = New System.Drawing.Size(33, 33)
         Me.PictureBox25.TabStop = False
@@ -1440,7 +1433,7 @@ Partial Class Test_Red_Tag
         '
         'PictureBox26
         '
-        Me.PictureBox26.Location = New System.Drawing.Point(51, 515)
+        Me.PictureBox26.Location = New System.Drawing.Point(45, 141)
         Me.PictureBox26.Name = "PictureBox26"
         Me.PictureBox26.Size = New System.Drawing.Size(33, 33)
         Me.PictureBox26.TabStop = False
@@ -1449,15 +1442,32 @@ Partial Class Test_Red_Tag
         'Button13
         '
         Me.Button13.BackColor = System.Drawing.SystemColors.Control
-        Me.Button13.Location = New System.Drawing.Point(90, 515)
+        Me.Button13.Location = New System.Drawing.Point(84, 141)
         Me.Button13.Name = "Button13"
         Me.Button13.Size = New System.Drawing.Size(185, 33)
         Me.Button13.Text = "Check"
         Me.Button13.UseVisualStyleBackColor = True
         '
+        'GroupBox14
+        '
+        Me.GroupBox14.Controls.Add(Me.TextBox29)
+        Me.GroupBox14.Controls.Add(Me.RadioButton53)
+        Me.GroupBox14.Controls.Add(Me.RadioButton54)
+        Me.GroupBox14.Controls.Add(Me.RadioButton55)
+        Me.GroupBox14.Controls.Add(Me.RadioButton56)
+        Me.GroupBox14.Controls.Add(Me.TextBox28)
+        Me.GroupBox14.Controls.Add(Me.PictureBox27)
+        Me.GroupBox14.Controls.Add(Me.PictureBox28)
+        Me.GroupBox14.Controls.Add(Me.Button14)
+        Me.GroupBox14.Location = New System.Drawing.Point(300, 374)
+        Me.GroupBox14.Name = "GroupBox14"
+        Me.GroupBox14.Size = New System.Drawing.Size(274, 178)
+        Me.GroupBox14.TabStop = False
+        Me.GroupBox14.Text = "Question 6"
+        '
         'TextBox29
         '
-        Me.TextBox29.Location = New System.Drawing.Point(306, 390)
+        Me.TextBox29.Location = New System.Drawing.Point(6, 16)
         Me.TextBox29.Multiline = True
         Me.TextBox29.Name = "TextBox29"
         Me.TextBox29.ReadOnly = True
@@ -1466,7 +1476,7 @@ Partial Class Test_Red_Tag
         '
         'RadioButton53
         '
-        Me.RadioButton53.Location = New System.Drawing.Point(306, 421)
+        Me.RadioButton53.Location = New System.Drawing.Point(6, 47)
         Me.RadioButton53.Name = "RadioButton53"
         Me.RadioButton53.Size = New System.Drawing.Size(263, 17)
         Me.RadioButton53.Text = "The scholar"
@@ -1474,7 +1484,7 @@ Partial Class Test_Red_Tag
         '
         'RadioButton54
         '
-        Me.RadioButton54.Location = New System.Drawing.Point(306, 438)
+        Me.RadioButton54.Location = New System.Drawing.Point(6, 64)
         Me.RadioButton54.Name = "RadioButton54"
         Me.RadioButton54.Size = New System.Drawing.Size(263, 17)
         Me.RadioButton54.Text = "A mountain"
@@ -1482,7 +1492,7 @@ Partial Class Test_Red_Tag
         '
         'RadioButton55
         '
-        Me.RadioButton55.Location = New System.Drawing.Point(306, 455)
+        Me.RadioButton55.Location = New System.Drawing.Point(6, 81)
         Me.RadioButton55.Name = "RadioButton55"
         Me.RadioButton55.Size = New System.Drawing.Size(263, 17)
         Me.RadioButton55.Text = "The sea"
@@ -1490,7 +1500,7 @@ Partial Class Test_Red_Tag
         '
         'RadioButton56
         '
-        Me.RadioButton56.Location = New System.Drawing.Point(306, 472)
+        Me.RadioButton56.Location = New System.Drawing.Point(6, 98)
         Me.RadioButton56.Name = "RadioButton56"
         Me.RadioButton56.Size = New System.Drawing.Size(263, 17)
         Me.RadioButton56.Text = "A sword"
@@ -1498,14 +1508,14 @@ Partial Class Test_Red_Tag
         '
         'TextBox28
         '
-        Me.TextBox28.Location = New System.Drawing.Point(306, 492)
+        Me.TextBox28.Location = New System.Drawing.Point(6, 118)
         Me.TextBox28.Name = "TextBox28"
         Me.TextBox28.ReadOnly = True
         Me.TextBox28.Size = New System.Drawing.Size(263, 20)
         '
         'PictureBox27
         '
-        Me.PictureBox27.Location = New System.Drawing.Point(306, 515)
+        Me.PictureBox27.Location = New System.Drawing.Point(6, 141)
         Me.PictureBox27.Name = "PictureBox27"
         Me.PictureBox27.Size = New System.Drawing.Size(33, 33)
         Me.PictureBox27.TabStop = False
@@ -1513,7 +1523,7 @@ Partial Class Test_Red_Tag
         '
         'PictureBox28
         '
-        Me.PictureBox28.Location = New System.Drawing.Point(345, 515)
+        Me.PictureBox28.Location = New System.Drawing.Point(45, 141)
         Me.PictureBox28.Name = "PictureBox28"
         Me.PictureBox28.Size = New System.Drawing.Size(33, 33)
         Me.PictureBox28.TabStop = False
@@ -1522,15 +1532,32 @@ Partial Class Test_Red_Tag
         'Button14
         '
         Me.Button14.BackColor = System.Drawing.SystemColors.Control
-        Me.Button14.Location = New System.Drawing.Point(384, 515)
+        Me.Button14.Location = New System.Drawing.Point(84, 141)
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(185, 33)
         Me.Button14.Text = "Check"
         Me.Button14.UseVisualStyleBackColor = True
         '
+        'GroupBox15
+        '
+        Me.GroupBox15.Controls.Add(Me.TextBox31)
+        Me.GroupBox15.Controls.Add(Me.RadioButton57)
+        Me.GroupBox15.Controls.Add(Me.RadioButton58)
+        Me.GroupBox15.Controls.Add(Me.RadioButton59)
+        Me.GroupBox15.Controls.Add(Me.RadioButton60)
+        Me.GroupBox15.Controls.Add(Me.TextBox30)
+        Me.GroupBox15.Controls.Add(Me.PictureBox29)
+        Me.GroupBox15.Controls.Add(Me.PictureBox30)
+        Me.GroupBox15.Controls.Add(Me.Button15)
+        Me.GroupBox15.Location = New System.Drawing.Point(6, 374)
+        Me.GroupBox15.Name = "GroupBox15"
+        Me.GroupBox15.Size = New System.Drawing.Size(274, 178)
+        Me.GroupBox15.TabStop = False
+        Me.GroupBox15.Text = "Question 5"
+        '
         'TextBox31
         '
-        Me.TextBox31.Location = New System.Drawing.Point(12, 390)
+        Me.TextBox31.Location = New System.Drawing.Point(6, 16)
         Me.TextBox31.Multiline = True
         Me.TextBox31.Name = "TextBox31"
         Me.TextBox31.ReadOnly = True
@@ -1539,7 +1566,7 @@ Partial Class Test_Red_Tag
         '
         'RadioButton57
         '
-        Me.RadioButton57.Location = New System.Drawing.Point(12, 421)
+        Me.RadioButton57.Location = New System.Drawing.Point(6, 47)
         Me.RadioButton57.Name = "RadioButton57"
         Me.RadioButton57.Size = New System.Drawing.Size(263, 17)
         Me.RadioButton57.Text = "Sang Yop Palkup Tulgi"
@@ -1547,7 +1574,7 @@ Partial Class Test_Red_Tag
         '
         'RadioButton58
         '
-        Me.RadioButton58.Location = New System.Drawing.Point(12, 438)
+        Me.RadioButton58.Location = New System.Drawing.Point(6, 64)
         Me.RadioButton58.Name = "RadioButton58"
         Me.RadioButton58.Size = New System.Drawing.Size(263, 17)
         Me.RadioButton58.Text = "Sang Dwijibo Jirugi"
@@ -1555,7 +1582,7 @@ Partial Class Test_Red_Tag
         '
         'RadioButton59
         '
-        Me.RadioButton59.Location = New System.Drawing.Point(12, 455)
+        Me.RadioButton59.Location = New System.Drawing.Point(6, 81)
         Me.RadioButton59.Name = "RadioButton59"
         Me.RadioButton59.Size = New System.Drawing.Size(263, 17)
         Me.RadioButton59.Text = "Dung Joomuk Yop Dwitcha Taerigi"
@@ -1563,7 +1590,7 @@ Partial Class Test_Red_Tag
         '
         'RadioButton60
         '
-        Me.RadioButton60.Location = New System.Drawing.Point(12, 472)
+        Me.RadioButton60.Location = New System.Drawing.Point(6, 98)
         Me.RadioButton60.Name = "RadioButton60"
         Me.RadioButton60.Size = New System.Drawing.Size(263, 17)
         Me.RadioButton60.Text = "Opun Sonkut Tulgi"
@@ -1571,14 +1598,14 @@ Partial Class Test_Red_Tag
         '
         'TextBox30
         '
-        Me.TextBox30.Location = New System.Drawing.Point(12, 492)
+        Me.TextBox30.Location = New System.Drawing.Point(6, 118)
         Me.TextBox30.Name = "TextBox30"
         Me.TextBox30.ReadOnly = True
         Me.TextBox30.Size = New System.Drawing.Size(263, 20)
         '
         'PictureBox29
         '
-        Me.PictureBox29.Location = New System.Drawing.Point(12, 515)
+        Me.PictureBox29.Location = New System.Drawing.Point(6, 141)
         Me.PictureBox29.Name = "PictureBox29"
         Me.PictureBox29.Size = New System.Drawing.Size(33, 33)
         Me.PictureBox29.TabStop = False
@@ -1586,7 +1613,7 @@ Partial Class Test_Red_Tag
         '
         'PictureBox30
         '
-        Me.PictureBox30.Location = New System.Drawing.Point(51, 515)
+        Me.PictureBox30.Location = New System.Drawing.Point(45, 141)
         Me.PictureBox30.Name = "PictureBox30"
         Me.PictureBox30.Size = New System.Drawing.Size(33, 33)
         Me.PictureBox30.TabStop = False
@@ -1595,15 +1622,32 @@ Partial Class Test_Red_Tag
         'Button15
         '
         Me.Button15.BackColor = System.Drawing.SystemColors.Control
-        Me.Button15.Location = New System.Drawing.Point(90, 515)
+        Me.Button15.Location = New System.Drawing.Point(84, 141)
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(185, 33)
         Me.Button15.Text = "Check"
         Me.Button15.UseVisualStyleBackColor = True
         '
+        'GroupBox16
+        '
+        Me.GroupBox16.Controls.Add(Me.TextBox33)
+        Me.GroupBox16.Controls.Add(Me.RadioButton61)
+        Me.GroupBox16.Controls.Add(Me.RadioButton62)
+        Me.GroupBox16.Controls.Add(Me.RadioButton63)
+        Me.GroupBox16.Controls.Add(Me.RadioButton64)
+        Me.GroupBox16.Controls.Add(Me.TextBox32)
+        Me.GroupBox16.Controls.Add(Me.PictureBox31)
+        Me.GroupBox16.Controls.Add(Me.PictureBox32)
+        Me.GroupBox16.Controls.Add(Me.Button16)
+        Me.GroupBox16.Location = New System.Drawing.Point(300, 374)
+        Me.GroupBox16.Name = "GroupBox16"
+        Me.GroupBox16.Size = New System.Drawing.Size(274, 178)
+        Me.GroupBox16.TabStop = False
+        Me.GroupBox16.Text = "Question 6"
+        '
         'TextBox33
         '
-        Me.TextBox33.Location = New System.Drawing.Point(306, 390)
+        Me.TextBox33.Location = New System.Drawing.Point(6, 16)
         Me.TextBox33.Multiline = True
         Me.TextBox33.Name = "TextBox33"
         Me.TextBox33.ReadOnly = True
@@ -1612,7 +1656,7 @@ Partial Class Test_Red_Tag
         '
         'RadioButton61
         '
-        Me.RadioButton61.Location = New System.Drawing.Point(306, 421)
+        Me.RadioButton61.Location = New System.Drawing.Point(6, 47)
         Me.RadioButton61.Name = "RadioButton61"
         Me.RadioButton61.Size = New System.Drawing.Size(263, 17)
         Me.RadioButton61.Text = "Gunnun Sogi"
@@ -1620,7 +1664,7 @@ Partial Class Test_Red_Tag
         '
         'RadioButton62
         '
-        Me.RadioButton62.Location = New System.Drawing.Point(306, 438)
+        Me.RadioButton62.Location = New System.Drawing.Point(6, 64)
         Me.RadioButton62.Name = "RadioButton62"
         Me.RadioButton62.Size = New System.Drawing.Size(263, 17)
         Me.RadioButton62.Text = "Niunja Sogi"
@@ -1628,7 +1672,7 @@ Partial Class Test_Red_Tag
         '
         'RadioButton63
         '
-        Me.RadioButton63.Location = New System.Drawing.Point(306, 455)
+        Me.RadioButton63.Location = New System.Drawing.Point(6, 81)
         Me.RadioButton63.Name = "RadioButton63"
         Me.RadioButton63.Size = New System.Drawing.Size(263, 17)
         Me.RadioButton63.Text = "Narani Sogi"
@@ -1636,7 +1680,7 @@ Partial Class Test_Red_Tag
         '
         'RadioButton64
         '
-        Me.RadioButton64.Location = New System.Drawing.Point(306, 472)
+        Me.RadioButton64.Location = New System.Drawing.Point(6, 98)
         Me.RadioButton64.Name = "RadioButton64"
         Me.RadioButton64.Size = New System.Drawing.Size(263, 17)
         Me.RadioButton64.Text = "Annun Sogi"
@@ -1644,14 +1688,14 @@ Partial Class Test_Red_Tag
         '
         'TextBox32
         '
-        Me.TextBox32.Location = New System.Drawing.Point(306, 492)
+        Me.TextBox32.Location = New System.Drawing.Point(6, 118)
         Me.TextBox32.Name = "TextBox32"
         Me.TextBox32.ReadOnly = True
         Me.TextBox32.Size = New System.Drawing.Size(263, 20)
         '
         'PictureBox31
         '
-        Me.PictureBox31.Location = New System.Drawing.Point(306, 515)
+        Me.PictureBox31.Location = New System.Drawing.Point(6, 141)
         Me.PictureBox31.Name = "PictureBox31"
         Me.PictureBox31.Size = New System.Drawing.Size(33, 33)
         Me.PictureBox31.TabStop = False
@@ -1659,7 +1703,7 @@ Partial Class Test_Red_Tag
         '
         'PictureBox32
         '
-        Me.PictureBox32.Location = New System.Drawing.Point(345, 515)
+        Me.PictureBox32.Location = New System.Drawing.Point(45, 141)
         Me.PictureBox32.Name = "PictureBox32"
         Me.PictureBox32.Size = New System.Drawing.Size(33, 33)
         Me.PictureBox32.TabStop = False
@@ -1668,7 +1712,7 @@ Partial Class Test_Red_Tag
         'Button16
         '
         Me.Button16.BackColor = System.Drawing.SystemColors.Control
-        Me.Button16.Location = New System.Drawing.Point(384, 515)
+        Me.Button16.Location = New System.Drawing.Point(84, 141)
         Me.Button16.Name = "Button16"
         Me.Button16.Size = New System.Drawing.Size(185, 33)
         Me.Button16.Text = "Check"
@@ -1720,6 +1764,10 @@ Partial Class Test_Red_Tag
         Me.MaximizeBox = False
         Me.Name = "Test_Red_Tag"
         Me.Text = "Red Tag Quiz"
+        Me.GroupBox16.ResumeLayout(False)
+        Me.GroupBox15.ResumeLayout(False)
+        Me.GroupBox14.ResumeLayout(False)
+        Me.GroupBox13.ResumeLayout(False)
         Me.GroupBox12.ResumeLayout(False)
         Me.GroupBox11.ResumeLayout(False)
         Me.GroupBox10.ResumeLayout(False)
@@ -1832,4 +1880,8 @@ Partial Class Test_Red_Tag
     Friend WithEvents PictureBox22 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox23 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox24 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
 End Class

@@ -129,6 +129,10 @@ Partial Public Class Test_Red_Tag
         Me.GroupBox10.ForeColor = Color.Black
         Me.GroupBox11.ForeColor = Color.Black
         Me.GroupBox12.ForeColor = Color.Black
+        Me.GroupBox13.ForeColor = Color.Black
+        Me.GroupBox14.ForeColor = Color.Black
+        Me.GroupBox15.ForeColor = Color.Black
+        Me.GroupBox16.ForeColor = Color.Black
 
         Me.Label1.ForeColor = Color.Black
         Me.Label2.ForeColor = Color.Black
@@ -248,6 +252,10 @@ Partial Public Class Test_Red_Tag
         Me.GroupBox10.BackColor = Color.Silver
         Me.GroupBox11.BackColor = Color.Silver
         Me.GroupBox12.BackColor = Color.Silver
+        Me.GroupBox13.BackColor = Color.Silver
+        Me.GroupBox14.BackColor = Color.Silver
+        Me.GroupBox15.BackColor = Color.Silver
+        Me.GroupBox16.BackColor = Color.Silver
     End Sub
 
     ''' <summary>
@@ -384,6 +392,10 @@ Partial Public Class Test_Red_Tag
         Me.GroupBox10.ForeColor = Color.White
         Me.GroupBox11.ForeColor = Color.White
         Me.GroupBox12.ForeColor = Color.White
+        Me.GroupBox13.ForeColor = Color.White
+        Me.GroupBox14.ForeColor = Color.White
+        Me.GroupBox15.ForeColor = Color.White
+        Me.GroupBox16.ForeColor = Color.White
 
         ' Only Label1 and Label2 are restyled. Their background is also set to black below, so
         ' their white text shows the same way wherever they are placed.
@@ -511,6 +523,10 @@ Partial Public Class Test_Red_Tag
         Me.GroupBox10.BackColor = Color.Black
         Me.GroupBox11.BackColor = Color.Black
         Me.GroupBox12.BackColor = Color.Black
+        Me.GroupBox13.BackColor = Color.Black
+        Me.GroupBox14.BackColor = Color.Black
+        Me.GroupBox15.BackColor = Color.Black
+        Me.GroupBox16.BackColor = Color.Black
 
 
 
@@ -664,6 +680,10 @@ Partial Public Class Test_Red_Tag
         Me.GroupBox10.ForeColor = Color.Red
         Me.GroupBox11.ForeColor = Color.Red
         Me.GroupBox12.ForeColor = Color.Red
+        Me.GroupBox13.ForeColor = Color.Red
+        Me.GroupBox14.ForeColor = Color.Red
+        Me.GroupBox15.ForeColor = Color.Red
+        Me.GroupBox16.ForeColor = Color.Red
 
         ' The labels follow the theme colour like the other text. Their background stays black
         ' below, as it does in default_black.
@@ -791,6 +811,10 @@ Partial Public Class Test_Red_Tag
         Me.GroupBox10.BackColor = Color.Black
         Me.GroupBox11.BackColor = Color.Black
         Me.GroupBox12.BackColor = Color.Black
+        Me.GroupBox13.BackColor = Color.Black
+        Me.GroupBox14.BackColor = Color.Black
+        Me.GroupBox15.BackColor = Color.Black
+        Me.GroupBox16.BackColor = Color.Black
         ' Button text stays black in both themes for the same reason as in default_black. The
         ' button backgrounds are left alone, so black text does not end up on a black face.
         Me.Button1.ForeColor = Color.Black

@@ -1,5 +1,6 @@
 ''' <summary>
-''' The Red Tag quiz, reached from its study window: all sixteen questions answered right.
+''' The Red Tag quiz, reached from its study window: all sixteen questions answered right, and
+''' the two lower questions of a page answered before either is checked.
 ''' </summary>
 Public Class RedTagQuizTests
 
@@ -21,5 +22,20 @@ Public Class RedTagQuizTests
         quiz.Button17.PerformClick()
         Expect(16, My.Settings.RedTag_Score, "best score stored")
         Expect(True, quiz.IsDisposed, "quiz closed by Done")
+    End Sub
+
+    Public Sub Both_lower_questions_of_a_page_answered_before_checking_score_2()
+        Dim study = Forms.Red_Tag_Terminology
+        study.Show()
+        study.Button5.PerformClick()
+        Dim quiz = Forms.Test_Red_Tag
+        quiz.TabControl1.SelectedTab = quiz.TabPage3
+        quiz.RadioButton51.Checked = True
+        quiz.RadioButton53.Checked = True
+        quiz.Button13.PerformClick()
+        quiz.Button14.PerformClick()
+        Expect("Correct", quiz.TextBox26.Text, "question 5")
+        Expect("Correct", quiz.TextBox28.Text, "question 6")
+        Expect("Current Score:2/16", quiz.Label1.Text, "current score")
     End Sub
 End Class
