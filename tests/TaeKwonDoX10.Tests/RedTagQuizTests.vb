@@ -4,11 +4,15 @@
 ''' </summary>
 Public Class RedTagQuizTests
 
-    Public Sub All_sixteen_right_scores_16_and_Done_stores_it()
+    Private Shared Function OpenQuiz() As Test_Red_Tag
         Dim study = Forms.Red_Tag_Terminology
         study.Show()
         study.Button5.PerformClick()
-        Dim quiz = Forms.Test_Red_Tag
+        Return Forms.Test_Red_Tag
+    End Function
+
+    Public Sub All_sixteen_right_scores_16_and_Done_stores_it()
+        Dim quiz = OpenQuiz()
         Expect(True, quiz.Visible, "quiz shown")
         Expect("Best Score:0/16", quiz.Label2.Text, "best score")
         Dim radios = {quiz.RadioButton1, quiz.RadioButton6, quiz.RadioButton11, quiz.RadioButton16, quiz.RadioButton18, quiz.RadioButton23,
@@ -25,10 +29,7 @@ Public Class RedTagQuizTests
     End Sub
 
     Public Sub Both_lower_questions_of_a_page_answered_before_checking_score_2()
-        Dim study = Forms.Red_Tag_Terminology
-        study.Show()
-        study.Button5.PerformClick()
-        Dim quiz = Forms.Test_Red_Tag
+        Dim quiz = OpenQuiz()
         quiz.TabControl1.SelectedTab = quiz.TabPage3
         quiz.RadioButton51.Checked = True
         quiz.RadioButton53.Checked = True
