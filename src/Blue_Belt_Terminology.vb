@@ -17,10 +17,15 @@ Public Class Blue_Belt_Terminology
 
     ''' <summary>
     ''' The address is handed to the shell, which opens it in the user's default browser. This form
-    ''' does not wait for the browser or track it.
+    ''' does not wait for the browser or track it. Where the shell can start no browser, a message
+    ''' says so and the form stays open.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        System.Diagnostics.Process.Start("http://www.youtube.com/watch?v=79vzu3Hgm3U")
+        Try
+            System.Diagnostics.Process.Start("http://www.youtube.com/watch?v=79vzu3Hgm3U")
+        Catch ex As System.ComponentModel.Win32Exception
+            MsgBox("The Video Could Not Be Opened. " & ex.Message)
+        End Try
     End Sub
 
     ''' <summary>

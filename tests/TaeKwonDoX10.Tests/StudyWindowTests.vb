@@ -28,4 +28,30 @@ Public Class StudyWindowTests
             Expect(True, window.IsDisposed, window.Name & " closed by Done")
         Next
     End Sub
+
+    ''' <summary>
+    ''' Blue Belt's video button hands its address to the system for the browser. Where no browser
+    ''' can be started (this machine's Mono cannot shell-execute a web address), a message says so
+    ''' and the study window stays open.
+    ''' </summary>
+    Public Sub Video_button_hands_on_its_address_or_says_it_could_not()
+        Dim study As New Blue_Belt_Terminology()
+        study.Show()
+        study.TabControl1.SelectedTab = study.TabPage3
+        Dim log As String = If(Environment.GetEnvironmentVariable("XDG_OPEN_LOG"), "/tmp/xdg-open.log")
+        IO.File.Delete(log)
+        Dim told As Boolean = False
+        Dim closer As New Timer() With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                        told = True
+                                        box.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        study.Button3.PerformClick()
+        closer.Stop()
+        Expect(True, told OrElse (IO.File.Exists(log) AndAlso IO.File.ReadAllText(log).Contains("79vzu3Hgm3U")), "address handed on, or the user told")
+        Expect(True, study.Visible, "study window still open")
+    End Sub
 End Class
