@@ -299,9 +299,6 @@ Partial Public Class Test_Black_Tag
         Button12.ForeColor = Color.Black
         Button17.ForeColor = Color.Black
         Button18.ForeColor = Color.Black
-
-        Dim ua As Color
-
     End Sub
 
     ''' <summary>
@@ -523,8 +520,5 @@ Partial Public Class Test_Black_Tag
         Button12.ForeColor = Color.Black
         Button17.ForeColor = Color.Black
         Button18.ForeColor = Color.Black
-
-        Dim ua As Color
-
     End Sub
 End Class

@@ -304,9 +304,5 @@ Partial Public Class Test_Blue_Belt
         Button16.ForeColor = Color.Black
         Button17.ForeColor = Color.Black
         Button18.ForeColor = Color.Black
-
-
-        Dim ua As Color
-
     End Sub
 End Class

@@ -309,9 +309,6 @@ Partial Public Class Test_Green_Belt
         Button16.ForeColor = Color.Black
         Button17.ForeColor = Color.Black
         Button18.ForeColor = Color.Black
-
-        Dim ua As Color
-
     End Sub
 
 #End Region

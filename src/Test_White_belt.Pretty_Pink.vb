@@ -297,9 +297,6 @@ Partial Public Class Test_White_belt
         Button16.ForeColor = Color.Black
         Button17.ForeColor = Color.Black
         Button18.ForeColor = Color.Black
-
-        Dim ua As Color
-
     End Sub
 
 End Class

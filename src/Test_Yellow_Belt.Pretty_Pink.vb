@@ -300,9 +300,6 @@ Partial Public Class Test_Yellow_Belt
         Button16.ForeColor = Color.Black
         Button17.ForeColor = Color.Black
         Button18.ForeColor = Color.Black
-
-        Dim xy As Color
-
     End Sub
 
 End Class

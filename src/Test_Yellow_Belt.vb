@@ -372,7 +372,6 @@ Partial Public Class Test_Yellow_Belt
         Me.Button16.ForeColor = Color.Black
         Me.Button17.ForeColor = Color.Black
         Me.Button18.ForeColor = Color.Black
-        Dim ua As Color
     End Sub
 
     Dim counter As Integer

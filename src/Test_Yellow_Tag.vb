@@ -387,7 +387,6 @@ Partial Public Class Test_Yellow_Tag
         Button16.ForeColor = Color.Black
         Button17.ForeColor = Color.Black
         Button18.ForeColor = Color.Black
-        Dim ua As Color
     End Sub
 
     Dim counter As Integer
